@@ -197,6 +197,11 @@ Public Class FrmStats
 
     End Sub
 
+    Private Sub btnSave_EnabledChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles btnSave.EnabledChanged
+        ' Undo is offered whenever Save is, so that unsaved edits can be taken back.
+        btnUndo.Enabled = btnSave.Enabled
+    End Sub
+
     Private Sub btnUndo_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnUndo.Click
         If ChangesMade = False Then
             MsgBox("Nothing to undo!", MsgBoxStyle.Information)
