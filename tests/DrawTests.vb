@@ -108,6 +108,10 @@ Public Class DrawTests
 
         Assert.Equal(1, Answered)
         Assert.True(Forms.FrmMain.Visible)
+        ' Closing saved the window's place, and kept the settings that still hold their defaults.
+        Settings.Reload()
+        Assert.Equal(70, Settings.draw_left)
+        Assert.Equal("2", Settings.wp_amount2)
         Forms.FrmDraw.Show()
         Assert.Equal(New Rectangle(70, 80, 640, 500), Forms.FrmDraw.Bounds)
     End Sub

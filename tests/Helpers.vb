@@ -10,11 +10,11 @@ Public MustInherit Class BlottoTest
 
     Protected Answered As Integer
 
+    ''' <summary>Starts as a first run: no settings saved, so every setting holds its default.</summary>
     Protected Sub New()
-        For Each setting As Configuration.SettingsProperty In Settings.Properties
-            Settings(setting.Name) = Convert.ChangeType(setting.DefaultValue, setting.PropertyType)
-        Next
-        Settings.Save()
+        Dim saved = IO.Path.Combine(Environment.GetFolderPath(Environment.SpecialFolder.LocalApplicationData), Application.ProductName)
+        If IO.Directory.Exists(saved) Then IO.Directory.Delete(saved, True)
+        Settings.Reload()
     End Sub
 
     Friend Shared ReadOnly Property Settings As ns_Blotto.My.MySettings

@@ -12,6 +12,15 @@ Namespace My
             End Get
         End Property
 
+        ' Mono stores a setting that was never set as an empty value; setting each to its own value
+        ' first makes Save store the value itself.
+        Public Overrides Sub Save()
+            For Each setting As Global.System.Configuration.SettingsPropertyValue In Me.PropertyValues
+                setting.PropertyValue = setting.PropertyValue
+            Next
+            MyBase.Save()
+        End Sub
+
         <Global.System.Configuration.UserScopedSettingAttribute(), Global.System.Configuration.DefaultSettingValueAttribute("10")> _
         Public Property Rows2Draw() As Integer
             Get
