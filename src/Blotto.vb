@@ -21,12 +21,12 @@ Public Module Blotto
 
     ''' <summary>RealGetal(t, i): ball i (1 lowest to 6 highest) of past draw t.</summary>
     Public RealGetal(,) As Integer
-    ''' <summary>How often each ball 1 to 45 was drawn.</summary>
-    Public FGetal(45) As Integer
-    ''' <summary>Number of past draws with k even (Ratio_eu) or k low (Ratio_lh) balls, k = 0 to 6.</summary>
-    Public Ratio_eu(), Ratio_lh() As Integer
 
     Dim Regels() As String
+    ' How often each ball 1 to 45 was drawn.
+    Dim FGetal(45) As Integer
+    ' Number of past draws with k even (Ratio_eu) or k low (Ratio_lh) balls, k = 0 to 6.
+    Dim Ratio_eu(), Ratio_lh() As Integer
     ' Mean (WM) and standard deviation of each ball position 1 to 6, set by initmain.
     Dim WM(6), SD(6) As Double
     Dim LaagsteAantal, HoogsteAantal As Integer
