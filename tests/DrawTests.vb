@@ -50,7 +50,8 @@ Public Class DrawTests
             For i = 0 To 5
                 Dim atPosition = History.Select(Function(d) CDbl(d.OrderBy(Function(b) b)(i))).ToArray
                 Dim mean = atPosition.Average
-                Assert.InRange(row(i), mean - 2 * Math.Sqrt(atPosition.Average(Function(v) (v - mean) ^ 2)), mean + 2 * Math.Sqrt(atPosition.Average(Function(v) (v - mean) ^ 2)))
+                Dim sd = Math.Sqrt(atPosition.Average(Function(v) (v - mean) ^ 2))
+                Assert.InRange(row(i), mean - 2 * sd, mean + 2 * sd)
             Next
             For c = 1 To 5
                 Assert.InRange(row.Count(Function(b) FuzzyClass(b) = c), 0, {1, 2, 3, 3, 3}(c - 1))
