@@ -31,9 +31,11 @@ Public Module Blotto
     Dim WM(6), SD(6) As Double
     Dim LaagsteAantal, HoogsteAantal As Integer
     Dim KlasseBreedte As Double
-    ' The strategy of the running search. A filter that is off is Nothing; a count that the filter
-    ' has no combo for keeps maximum 0, so rows with that count are refused.
-    Dim MaxEU(), MaxLH(), MaxKol(), MaxRij(), MaxKlasse() As Integer
+    ' The strategy of the running search. MaxFilter holds the maxima of the even-uneven, low-high,
+    ' free-column and free-row filters, indexed by the row's count (see Kenmerken); a filter that
+    ' is off is Nothing, and a count that the filter has no combo for keeps maximum 0, so rows with
+    ' that count are refused. MaxKlasse holds the bias maxima of class 1 to 5.
+    Dim MaxFilter()(), MaxKlasse() As Integer
 
     Public Sub VulFGetal()
         Regels = IO.File.ReadAllLines(IO.Path.Combine(IO.Path.GetDirectoryName(Application.ExecutablePath), "lotto.dat")).Where(Function(r) r.Trim <> "").ToArray
@@ -80,11 +82,18 @@ Public Module Blotto
         Return 9 - ballen.Select(Function(b) (b - 1) \ 5).Distinct.Count
     End Function
 
+    ''' <summary>The row's even balls, low balls, free columns and free rows, in the order of MaxFilter.</summary>
+    Private Function Kenmerken(ByVal ballen() As Integer) As Integer()
+        Return New Integer() {AantalEven(ballen), AantalLaag(ballen), VrijeKolommen(ballen), VrijeRijen(ballen)}
+    End Function
+
     ''' <summary>Number of past draws per value 0 to 9 of the given count.</summary>
     Private Function Verdeling(ByVal telling As Func(Of Integer(), Integer)) As Integer()
         Dim aantal(9) As Integer
+        Dim k As Integer
         For t As Integer = 1 To GlobalVariables.AantalTrekkingen
-            aantal(telling(Trekking(t))) = aantal(telling(Trekking(t))) + 1
+            k = telling(Trekking(t))
+            aantal(k) = aantal(k) + 1
         Next
         Return aantal
     End Function
@@ -295,15 +304,16 @@ Public Module Blotto
         With My.Settings
             ' Maxima indexed by the row's count: even or low balls 0 to 6, free columns 0 to 4,
             ' free rows 0 to 8, class 1 to 5.
-            MaxEU = If(.UseueFilter, New Integer() {.MaxUe06, .MaxUe15, .MaxUe24, .MaxUe33, .MaxUe42, .MaxUe51, .MaxUe60}, Nothing)
-            MaxLH = If(.UselhFilter, New Integer() {.MaxLh06, .MaxLh15, .MaxLh24, .MaxLh33, .MaxLh42, .MaxLh51, .MaxLh60}, Nothing)
-            MaxKol = If(.usecolFilter, New Integer() {.ColsFree0, .ColsFree1, .ColsFree2, 0, 0}, Nothing)
-            MaxRij = If(.UserowFilter, New Integer() {0, 0, 0, .RowsFree3, .RowsFree4, .RowsFree5, .RowsFree6, 0, 0}, Nothing)
+            MaxFilter = New Integer()() {
+                If(.UseueFilter, New Integer() {.MaxUe06, .MaxUe15, .MaxUe24, .MaxUe33, .MaxUe42, .MaxUe51, .MaxUe60}, Nothing),
+                If(.UselhFilter, New Integer() {.MaxLh06, .MaxLh15, .MaxLh24, .MaxLh33, .MaxLh42, .MaxLh51, .MaxLh60}, Nothing),
+                If(.usecolFilter, New Integer() {.ColsFree0, .ColsFree1, .ColsFree2, 0, 0}, Nothing),
+                If(.UserowFilter, New Integer() {0, 0, 0, .RowsFree3, .RowsFree4, .RowsFree5, .RowsFree6, 0, 0}, Nothing)}
             MaxKlasse = New Integer() {0, .SpeedClass1, .SpeedClass2, .SpeedClass3, .SpeedClass4, .SpeedClass5}
 
             FrmDraw.Text7.Text = CStr(.Sdev)
-            FrmDraw.Text8.Text = Strategie(.UselhFilter, MaxLH)
-            FrmDraw.Text9.Text = Strategie(.UseueFilter, MaxEU)
+            FrmDraw.Text8.Text = Strategie(.UselhFilter, MaxFilter(1))
+            FrmDraw.Text9.Text = Strategie(.UseueFilter, MaxFilter(0))
             FrmDraw.txtcolsfree.Text = Strategie(.usecolFilter, New Integer() {.ColsFree0, .ColsFree1, .ColsFree2})
             FrmDraw.txtrowsfree.Text = Strategie(.UserowFilter, New Integer() {.RowsFree3, .RowsFree4, .RowsFree5, .RowsFree6})
             FrmDraw.Text10.Text = String.Join("-", MaxKlasse.Skip(1))
@@ -332,11 +342,12 @@ Public Module Blotto
         Dim rijen As Integer = My.Settings.Rows2Draw
         Dim breedte As Double = My.Settings.Sdev
         Dim gevonden(rijen)() As Integer
-        Dim eu(6), lh(6), kol(4), rij(8) As Integer
+        ' Rows of this attempt per count of each filter.
+        Dim aantal()() As Integer = {New Integer(6) {}, New Integer(6) {}, New Integer(4) {}, New Integer(8) {}}
         Dim start As Date = Date.Now
         Dim r As Integer = 1
-        Dim pogingen, i As Integer
-        Dim ballen() As Integer
+        Dim pogingen, i, f As Integer
+        Dim ballen(), kenmerk() As Integer
         Dim item As ListViewItem
 
         Do While r <= rijen
@@ -355,11 +366,11 @@ Public Module Blotto
             Next
             Array.Sort(ballen)
 
-            If RijPast(ballen, breedte, eu, lh, kol, rij) Then
-                eu(AantalEven(ballen)) = eu(AantalEven(ballen)) + 1
-                lh(AantalLaag(ballen)) = lh(AantalLaag(ballen)) + 1
-                kol(VrijeKolommen(ballen)) = kol(VrijeKolommen(ballen)) + 1
-                rij(VrijeRijen(ballen)) = rij(VrijeRijen(ballen)) + 1
+            kenmerk = Kenmerken(ballen)
+            If RijPast(ballen, kenmerk, breedte, aantal) Then
+                For f = 0 To 3
+                    aantal(f)(kenmerk(f)) = aantal(f)(kenmerk(f)) + 1
+                Next
                 gevonden(r) = ballen
                 r = r + 1
             End If
@@ -379,18 +390,20 @@ Public Module Blotto
     ''' True when each ball lies in its position's band, no class holds more balls than its bias
     ''' maximum, and each filter that is on still has room for the row's count.
     ''' </summary>
-    Private Function RijPast(ByVal ballen() As Integer, ByVal breedte As Double, ByVal eu() As Integer, ByVal lh() As Integer, ByVal kol() As Integer, ByVal rij() As Integer) As Boolean
-        Dim i, c As Integer
+    Private Function RijPast(ByVal ballen() As Integer, ByVal kenmerk() As Integer, ByVal breedte As Double, ByVal aantal()() As Integer) As Boolean
+        Dim i, c, f As Integer
+        Dim klassen(5) As Integer
         For i = 1 To 6
             If Math.Abs(ballen(i - 1) - WM(i)) > breedte * SD(i) Then Return False
+            c = FuzzyClass(ballen(i - 1))
+            klassen(c) = klassen(c) + 1
         Next
         For c = 1 To 5
-            If ballen.Count(Function(b) FuzzyClass(b) = c) > MaxKlasse(c) Then Return False
+            If klassen(c) > MaxKlasse(c) Then Return False
         Next
-        If MaxEU IsNot Nothing AndAlso eu(AantalEven(ballen)) >= MaxEU(AantalEven(ballen)) Then Return False
-        If MaxLH IsNot Nothing AndAlso lh(AantalLaag(ballen)) >= MaxLH(AantalLaag(ballen)) Then Return False
-        If MaxKol IsNot Nothing AndAlso kol(VrijeKolommen(ballen)) >= MaxKol(VrijeKolommen(ballen)) Then Return False
-        If MaxRij IsNot Nothing AndAlso rij(VrijeRijen(ballen)) >= MaxRij(VrijeRijen(ballen)) Then Return False
+        For f = 0 To 3
+            If MaxFilter(f) IsNot Nothing AndAlso aantal(f)(kenmerk(f)) >= MaxFilter(f)(kenmerk(f)) Then Return False
+        Next
         Return True
     End Function
 End Module
