@@ -335,8 +335,8 @@ Public Module Blotto
     End Sub
 
     ''' <summary>
-    ''' One attempt: fills FrmDraw.lvlotto with Rows2Draw rows that fit the strategy. False when
-    ''' stopped, or not filled within Maxsecs seconds.
+    ''' One attempt: empties FrmDraw.lvlotto and fills it with Rows2Draw rows that fit the strategy.
+    ''' False when stopped, or not filled within Maxsecs seconds.
     ''' </summary>
     Private Function VulPoging() As Boolean
         Dim rijen As Integer = My.Settings.Rows2Draw
@@ -376,6 +376,7 @@ Public Module Blotto
             End If
         Loop
 
+        FrmDraw.lvlotto.Items.Clear()
         For r = 1 To rijen
             item = New ListViewItem(CStr(r))
             For i = 0 To 5

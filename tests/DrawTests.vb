@@ -72,7 +72,9 @@ Public Class DrawTests
     <Fact>
     Public Sub PauseHoldsTheSearchAndShowBestListsTheBestAttempt()
         Dim tick = 0
-        Dim runsPaused, runsLater As Integer
+        Dim runsPaused, runsLater, listed As Integer
+        Dim shown, expected As String
+        Dim savable As Boolean
         RunDraw(Sub()
                  Dim draw = Forms.FrmDraw
                  tick = tick + 1
@@ -83,18 +85,29 @@ Public Class DrawTests
                          runsPaused = NumberOfRuns
                      Case 6
                          runsLater = NumberOfRuns
+                         draw.btn_showbest.PerformClick()
+                         listed = draw.lvlotto.Items.Count
+                         shown = draw.lblpoging.Text
+                         expected = "Best attempt (nr " & BestDraw.Poging & " of total " & NumberOfRuns & ")"
+                         savable = draw.btnsave.Enabled
                          draw.btn_pause.PerformClick()
                      Case Else
                          If tick > 6 And NumberOfRuns > runsLater Then draw.cmdstop.PerformClick()
                  End Select
              End Sub)
 
-        Dim form = Forms.FrmDraw
         Assert.Equal(runsPaused, runsLater)
+        Assert.Equal(10, listed)
+        Assert.StartsWith(expected, shown)
+        Assert.True(savable)
+
+        ' After Continue, the rows that Show Best listed are not scored with the next attempt: the
+        ' overview holds the hits of the rows listed now.
+        Dim form = Forms.FrmDraw
         form.btn_showbest.PerformClick()
-        Assert.Equal(10, form.lvlotto.Items.Count)
-        Assert.StartsWith("Best attempt (nr " & BestDraw.Poging & " of total " & NumberOfRuns & ")", form.lblpoging.Text)
-        Assert.True(form.btnsave.Enabled)
+        Dim rows = form.lvlotto.Items.Cast(Of ListViewItem).Select(Function(item) Enumerable.Range(1, 6).Select(Function(k) CInt(item.SubItems(k).Text)).ToArray).ToArray
+        Dim hits = Function(k As Integer) History.Sum(Function(d) rows.Count(Function(r) r.Intersect(d).Count = k))
+        Assert.Equal(Enumerable.Range(2, 5).Select(Function(k) k & " correct: " & hits(k)), form.Text1.Lines.Skip(1))
     End Sub
 
     <Fact>
