@@ -201,7 +201,12 @@ Public Class FrmMain
     End Sub
 
     Private Sub mnu_onine_help_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles mnu_onine_help.Click
-        System.Diagnostics.Process.Start("http://www.lottohelp.example/Blotto/blotto.html")
+        Try
+            System.Diagnostics.Process.Start("http://www.lottohelp.example/Blotto/blotto.html")
+        Catch ex As System.ComponentModel.Win32Exception
+            ' Mono (since 6.6) no longer hands a URL to the desktop's opener.
+            System.Diagnostics.Process.Start("xdg-open", "http://www.lottohelp.example/Blotto/blotto.html")
+        End Try
     End Sub
 
     Private Sub UpdateLottodatToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)

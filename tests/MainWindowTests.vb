@@ -41,4 +41,34 @@ Public Class MainWindowTests
         about.btnOK.PerformClick()
         Assert.True(about.IsDisposed)
     End Sub
+
+    <Fact>
+    Public Sub OnlineHelpHandsTheHelpPageToTheBrowserAndTheProgramKeepsRunning()
+        ' BROWSER is the script that xdg-open hands a URL to: this one writes it to a file.
+        Dim folder = IO.Directory.CreateDirectory(IO.Path.Combine(IO.Path.GetTempPath(), "blotto-browser")).FullName
+        Dim script = IO.Path.Combine(folder, "browser")
+        Dim opened = IO.Path.Combine(folder, "opened")
+        IO.File.Delete(opened)
+        IO.File.WriteAllText(script, "#!/bin/sh" & vbLf & "echo ""$1"" > """ & opened & ".part"" && mv """ & opened & ".part"" """ & opened & """" & vbLf)
+        Diagnostics.Process.Start("chmod", "+x " & script).WaitForExit()
+        Environment.SetEnvironmentVariable("BROWSER", script)
+
+        Dim main = StartMain(FourDraws)
+        main.mnu_onine_help.PerformClick()
+        Dim waited = Diagnostics.Stopwatch.StartNew
+        Do Until IO.File.Exists(opened) OrElse waited.Elapsed.TotalSeconds > 10
+            Threading.Thread.Sleep(50)
+        Loop
+
+        Assert.Equal("http://www.lottohelp.example/Blotto/blotto.html", IO.File.ReadAllText(opened).Trim)
+        Assert.True(main.Visible)
+    End Sub
+
+    <Fact>
+    Public Sub ExitClosesTheMainWindow()
+        Dim main = StartMain(FourDraws)
+        main.ExitItem.PerformClick()
+
+        Assert.False(main.Visible)
+    End Sub
 End Class
