@@ -77,6 +77,8 @@ Public Class DrawTests
         Dim savable As Boolean
         RunDraw(Sub()
                  Dim draw = Forms.FrmDraw
+                 ' The attempt that runs at Pause is still scored: CheckSet empties the list when done.
+                 If tick = 1 And (NumberOfRuns = 0 Or draw.lvlotto.Items.Count > 0) Then Return
                  tick = tick + 1
                  Select Case tick
                      Case 1

@@ -70,5 +70,8 @@ Public Class MainWindowTests
         main.ExitItem.PerformClick()
 
         Assert.False(main.Visible)
+        ' Application.Exit leaves a quit message for the next message loop: the program's own loop
+        ' would end on it, so take it here, before a later test's message box does.
+        Application.DoEvents()
     End Sub
 End Class
