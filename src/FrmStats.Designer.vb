@@ -178,7 +178,6 @@ Partial Class FrmStats
         Me.grflh.Margin = New System.Windows.Forms.Padding(2)
         Me.grflh.Name = "grflh"
         Series2.ChartArea = "ChartArea1"
-        Series2.Legend = "Legend1"
         Series2.Name = "Series1"
         Me.grflh.Series.Add(Series2)
         Me.grflh.Size = New System.Drawing.Size(229, 170)

@@ -138,7 +138,6 @@ Namespace System.Windows.Forms.DataVisualization.Charting
     Public Class Series
         Public Name As String
         Public ChartArea As String
-        Public Legend As String
         Public MarkerSize As Integer
         Public YValuesPerPoint As Integer
         Public YValueType As ChartValueType
