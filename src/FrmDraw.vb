@@ -319,8 +319,7 @@ Public Class FrmDraw
 
 
         mySaveFileDialog.Filter = "Excel (csv)|*.csv"
-        ' The hh format is the 12-hour clock, so a morning and an evening save share a name.
-        mySaveFileDialog.FileName = "BlottoBest_" + Now.ToString("yyyyMMdd_hhmm") + ".csv"
+        mySaveFileDialog.FileName = "BlottoBest_" + Now.ToString("yyyyMMdd_HHmm") + ".csv"
 
         result = mySaveFileDialog.ShowDialog()
 
@@ -330,8 +329,8 @@ Public Class FrmDraw
 
 
         If mySaveFileDialog.FileName <> "" Then
-            myStream = New FileStream(mySaveFileDialog.FileName, FileMode.Create, FileAccess.Write)
             Try
+                myStream = New FileStream(mySaveFileDialog.FileName, FileMode.Create, FileAccess.Write)
                 Dim writer As New StreamWriter(myStream)
                 ' Fields are separated by semicolons, and every row line ends with one.
                 writer.WriteLine("Row;Ball 1;Ball 2; Ball 3; Ball 4; Ball 5; Ball6;")
@@ -423,6 +422,12 @@ Public Class FrmDraw
                 writer.Flush()
                 myStream.Close()
             Catch Exceptie As Exception
+                ' Closing writes what the stream still holds, and throws again where the disk is full,
+                ' but it closes the file all the same.
+                Try
+                    If myStream IsNot Nothing Then myStream.Close()
+                Catch
+                End Try
                 MsgBox("Can't create or write the file", MsgBoxStyle.Exclamation)
                 Exit Sub
             End Try

@@ -132,6 +132,41 @@ Public Class DrawTests
         Assert.Equal(New Rectangle(70, 80, 640, 500), Forms.FrmDraw.Bounds)
     End Sub
 
+    ''' <summary>Types the name into the next Save As dialog and clicks Save.</summary>
+    Private Shared Sub SaveAs(ByVal name As String)
+        Dim timer As New Timer With {.Interval = 20}
+        AddHandler timer.Tick, Sub()
+                                   For Each dialog In Application.OpenForms.Cast(Of Form).Where(Function(f) f.Text = "Save As").ToArray
+                                       timer.Stop()
+                                       dialog.Controls.OfType(Of ComboBox).First(Function(c) c.Text.EndsWith(".csv")).Text = name
+                                       dialog.Controls.OfType(Of Button).First(Function(b) b.Text = "Save").PerformClick()
+                                   Next
+                               End Sub
+        timer.Start()
+    End Sub
+
+    <Fact>
+    Public Sub SaveBestWritesTheBestRowsAndSaysSoWhenTheFileCantBeMade()
+        RunDraw(Sub() If NumberOfRuns >= 1 Then Forms.FrmDraw.cmdstop.PerformClick())
+        Dim draw = Forms.FrmDraw
+        draw.btn_showbest.PerformClick()
+
+        ' No file can be made in /proc: a message says so, and the program goes on.
+        SaveAs("/proc/BlottoBest.csv")
+        Answer(DialogResult.OK)
+        draw.btnsave.PerformClick()
+        Assert.Equal(1, Answered)
+
+        Dim file = IO.Path.Combine(IO.Path.GetTempPath(), "BlottoBest.csv")
+        IO.File.Delete(file)
+        SaveAs(file)
+        Answer(DialogResult.OK)
+        draw.btnsave.PerformClick()
+        Assert.Equal(2, Answered)
+        Assert.Equal(draw.lvlotto.Items.Cast(Of ListViewItem).Select(Function(item) String.Join(";", item.SubItems.Cast(Of ListViewItem.ListViewSubItem).Select(Function(s) s.Text)) & ";"),
+                     IO.File.ReadLines(file).Skip(1).Take(draw.lvlotto.Items.Count))
+    End Sub
+
     <Fact>
     Public Sub AnAttemptNotFilledInTimeIsGivenUpAndCounted()
         ' Every row has an even count that the even-uneven filter allows no row for.
