@@ -2,7 +2,7 @@ Imports System.IO
 
 Public Class FrmDraw
 
-    Private Sub Button1_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles cmdstop.Click
+    Private Sub cmdstop_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles cmdstop.Click
         ' The stop time is stamped here so ShowBest measures up to the moment of stopping.
         BestDraw.StopTijd = Date.Now
         ' Clearing the pause flag as well means a stop from the paused state leaves only the

@@ -334,7 +334,7 @@ Public Class FrmStats
 
     End Sub
 
-    Private Sub CheckBox1_CheckedChanged_1(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles chkusecolfilter.CheckedChanged
+    Private Sub chkusecolfilter_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles chkusecolfilter.CheckedChanged
         ChangesMade = True
         btnSave.Enabled = True
         ' Enabling the combos comes before ChangeCols so the label shows the current remainder.
@@ -469,7 +469,7 @@ Public Class FrmStats
         ChangeRows()
     End Sub
 
-    Private Sub cbmdead_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmbdead.SelectedIndexChanged
+    Private Sub cmbdead_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmbdead.SelectedIndexChanged
         ' The bias and SD combos do no range counting. Any pick only marks the form changed.
         ChangesMade = True
         btnSave.Enabled = True
