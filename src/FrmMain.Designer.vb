@@ -44,7 +44,7 @@ Partial Class FrmMain
         Me.ExitItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.HelpItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.AboutItem = New System.Windows.Forms.ToolStripMenuItem()
-        Me.mnu_onine_help = New System.Windows.Forms.ToolStripMenuItem()
+        Me.mnu_online_help = New System.Windows.Forms.ToolStripMenuItem()
         CType(Me.grfall, System.ComponentModel.ISupportInitialize).BeginInit()
         Me.Hoofdmenu.SuspendLayout()
         Me.SuspendLayout()
@@ -188,7 +188,7 @@ Partial Class FrmMain
         '
         'HelpItem
         '
-        Me.HelpItem.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.AboutItem, Me.mnu_onine_help})
+        Me.HelpItem.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.AboutItem, Me.mnu_online_help})
         Me.HelpItem.Name = "HelpItem"
         Me.HelpItem.Size = New System.Drawing.Size(44, 22)
         Me.HelpItem.Text = "Help"
@@ -199,11 +199,11 @@ Partial Class FrmMain
         Me.AboutItem.Size = New System.Drawing.Size(137, 22)
         Me.AboutItem.Text = "About"
         '
-        'mnu_onine_help
+        'mnu_online_help
         '
-        Me.mnu_onine_help.Name = "mnu_onine_help"
-        Me.mnu_onine_help.Size = New System.Drawing.Size(137, 22)
-        Me.mnu_onine_help.Text = "Online Help"
+        Me.mnu_online_help.Name = "mnu_online_help"
+        Me.mnu_online_help.Size = New System.Drawing.Size(137, 22)
+        Me.mnu_online_help.Text = "Online Help"
         '
         'FrmMain
         '
@@ -248,5 +248,5 @@ Partial Class FrmMain
     Friend WithEvents HelpItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents AboutItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents ExitItem As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents mnu_onine_help As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents mnu_online_help As System.Windows.Forms.ToolStripMenuItem
 End Class

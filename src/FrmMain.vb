@@ -200,7 +200,7 @@ Public Class FrmMain
 
     End Sub
 
-    Private Sub mnu_onine_help_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles mnu_onine_help.Click
+    Private Sub mnu_online_help_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles mnu_online_help.Click
         Try
             System.Diagnostics.Process.Start("http://www.lottohelp.example/Blotto/blotto.html")
         Catch ex As System.ComponentModel.Win32Exception

@@ -54,7 +54,7 @@ Public Class MainWindowTests
         Environment.SetEnvironmentVariable("BROWSER", script)
 
         Dim main = StartMain(FourDraws)
-        main.mnu_onine_help.PerformClick()
+        main.mnu_online_help.PerformClick()
         Dim waited = Diagnostics.Stopwatch.StartNew
         Do Until IO.File.Exists(opened) OrElse waited.Elapsed.TotalSeconds > 10
             Threading.Thread.Sleep(50)
