@@ -56,7 +56,7 @@ Public Class FrmDraw
 
     Public Sub CheckSet()
         'Check SET. Calculate waarde in Euros.
-        Dim t, x, i, a, b, c, goed As Integer
+        Dim t, x, i, goed As Integer
         Dim goed2, goed3, setgoed4, setgoed5, setgoed6 As Integer
         Dim waarde, ticket_geld As Integer
 
@@ -227,7 +227,7 @@ Public Class FrmDraw
         lvlotto.Items.Clear()
         Dim item1 As ListViewItem
         ' Index 0 of BestRow is skipped; rows are shown from 1.
-        For k = 1 To CInt(BestRow.Count) - 1
+        For k = 1 To BestRow.Count - 1
             item1 = New ListViewItem
             With item1
                 .Text = CStr(k)

@@ -161,8 +161,7 @@ Public Class FrmStats
         Return Val(listaantal.Text) - Val(cmbfreerows3.Text) - Val(cmbfreerows4.Text) - Val(cmbfreerows5.Text) - Val(cmbfreerows6.Text)
     End Function
     Private Sub listaantal_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles listaantal.SelectedIndexChanged
-        Dim x, y As Integer
-        y = cmbfreecols0.Items.Count - 1
+        Dim x As Integer
         ' listaantal holds "1" to "40" in order, so SelectedIndex + 1 is the number of rows
         ' picked. Index 9 means 10 rows.
         x = listaantal.SelectedIndex + 1
@@ -228,7 +227,6 @@ Public Class FrmStats
     ''' </summary>
     Private Sub Ftab_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles FTab.SelectedIndexChanged
         ' Check if ranges are valid giving the tab change action
-        Dim currindx As Integer = FTab.SelectedIndex
         Dim currtabb As TabPage = FTab.SelectedTab
         If Not currtabb.Text = CurrFtab Then
             Select Case CurrFtab
