@@ -63,7 +63,7 @@ Public Class FrmDraw
         Dim itemX As ListViewItem
         Dim itemY As ListViewItem
 
-        Dim ekstra As Integer
+        Dim bal As Integer
 
         ' Each row is checked against every draw; the counts add up over all draws, so one row can
         ' score several times in one attempt.
@@ -73,9 +73,9 @@ Public Class FrmDraw
                 ' Subitems 1 to 6 hold the balls and subitem 0 the row number, so the loop stops
                 ' when x reaches 7.
                 Do
-                    ekstra = Val(itemX.SubItems(x).Text)
+                    bal = Val(itemX.SubItems(x).Text)
                     For i = 1 To 6
-                        If ekstra = RealGetal(t, i) Then
+                        If bal = RealGetal(t, i) Then
                             goed = goed + 1
                         End If
                     Next i

@@ -22,14 +22,14 @@ Public Class FrmStats
         DrawColsFree()
         DrawRowsFree()
         DrawFuzzy()
-        Dim mybloklijst() As Color = New Color() {Color.Black, Color.Blue, Color.Yellow, Color.Green, Color.Red}
+        Dim FuzzyColors() As Color = New Color() {Color.Black, Color.Blue, Color.Yellow, Color.Green, Color.Red}
 
 
         ' Each bias point's XValue is its class number, 1 (Dead) to 5 (Hot), so XValue - 1 indexes
         ' the five colours. Class 3 (Average) gets Yellow. A point with an XValue outside 1..5
         ' would index past the array.
         For Each punt As DataVisualization.Charting.DataPoint In grffuzzy.Series.Item("Series1").Points
-            punt.Color = mybloklijst(punt.XValue - 1) 'set colors
+            punt.Color = FuzzyColors(punt.XValue - 1) 'set colors
         Next
 
     End Sub
@@ -227,8 +227,8 @@ Public Class FrmStats
     ''' </summary>
     Private Sub Ftab_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles FTab.SelectedIndexChanged
         ' Check if ranges are valid giving the tab change action
-        Dim currtabb As TabPage = FTab.SelectedTab
-        If Not currtabb.Text = CurrFtab Then
+        Dim currtab As TabPage = FTab.SelectedTab
+        If Not currtab.Text = CurrFtab Then
             Select Case CurrFtab
                 Case "Even-Uneven"
                     ' This check looks at the filter checkbox's Enabled state, not its Checked
@@ -238,7 +238,7 @@ Public Class FrmStats
                             FTab.SelectedIndex = CurrFtIndex
                         Else
                             CurrFtIndex = FTab.SelectedIndex
-                            CurrFtab = currtabb.Text
+                            CurrFtab = currtab.Text
                         End If
                     End If
 
@@ -248,7 +248,7 @@ Public Class FrmStats
                             FTab.SelectedIndex = CurrFtIndex
                         Else
                             CurrFtIndex = FTab.SelectedIndex
-                            CurrFtab = currtabb.Text
+                            CurrFtab = currtab.Text
                         End If
                     End If
 
@@ -261,12 +261,12 @@ Public Class FrmStats
                         FTab.SelectedIndex = CurrFtIndex
                     Else
                         CurrFtIndex = FTab.SelectedIndex
-                        CurrFtab = currtabb.Text
+                        CurrFtab = currtab.Text
                     End If
                 ' Bias, SD and Best have no range check, so leaving them is always allowed.
                 Case Else
                     CurrFtIndex = FTab.SelectedIndex
-                    CurrFtab = currtabb.Text
+                    CurrFtab = currtab.Text
             End Select
         End If
     End Sub
